@@ -83,8 +83,12 @@ Public Class Form1
         BS = Val(BottleSize.Text)
         ' Nicotine concentrate needed in mL is target / concentrate strength × bottle. For
         ' example, 3 / 100 × 500 = 15 mL. A concentrate strength of 0 passes the range check, and
-        ' Double division by it gives Infinity or NaN rather than an exception.
+        ' Double division by it gives Infinity, which the checks below refuse. A desired strength
+        ' of 0 needs no nicotine, even from a concentrate of 0, where 0 / 0 would give NaN.
         NBTA = ((Sttb / Ntb) * BS)
+        If Sttb = 0 Then
+            NBTA = 0
+        End If
 
 
         If Base.SelectedItem = "PG" Then
@@ -151,6 +155,14 @@ Public Class Form1
 
             Remain = (Val(FL1Per.Text) + Val(FL2Per.Text) + Val(FL3Per.Text))
             Remain = Remain / 100 * BS
+            ' Flavour comes out of the PG share, so it must fit in it.
+            If Remain > BS - TotalRatio Then
+                MsgBox("With " + RawNic.Text + "mG VG base nicotine, the amount of the flavoring does not allow the ratio to work." + vbCrLf _
+                       + "Some helpful options: " + vbCrLf _
+                       + vbTab + "1) Increase the PG ratio" + vbCrLf _
+                       + vbTab + "2) Use less flavoring", MsgBoxStyle.OkOnly, "Problem...")
+                Exit Sub
+            End If
             Nic.Text = String.Format("{0:n1}", NBTA)
             Fvo1.Text = F1.Text
             Fvo2.Text = F2.Text
@@ -324,18 +336,19 @@ Public Class Form1
         Dim S As New SaveFileDialog()
         RichTextBox1.Text = ""
         ' There are 18 fields, always in this order, and ROpen_Click reads them back by position.
-        ' A "|" typed into a flavour name would split that field in two and shift every later one.
+        ' A "|" typed into a flavour name is left out, as it would split that field in two and
+        ' shift every later one.
         RichTextBox1.Text = Base.SelectedItem & "|" _
                 & RawNic.Text & "|" _
                 & BottleSize.Text & "|" _
                 & Strength.Text & "|" _
                 & RatioP.Text & "|" _
                 & RatioV.Text & "|" _
-                & F1.Text & "|" _
+                & F1.Text.Replace("|", "") & "|" _
                 & FL1Per.Text & "|" _
-                & F2.Text & "|" _
+                & F2.Text.Replace("|", "") & "|" _
                 & FL2Per.Text & "|" _
-                & F3.Text & "|" _
+                & F3.Text.Replace("|", "") & "|" _
                 & FL3Per.Text & "|" _
                 & Nic.Text & "|" _
                 & PG.Text & "|" _

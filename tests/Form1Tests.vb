@@ -95,6 +95,10 @@ Public Class Form1Tests
             ("Problem...", Sub()
                                Form.Base.SelectedItem = "VG"
                                Form.RawNic.Text = "1"
+                           End Sub),
+            ("Problem...", Sub()
+                               Form.Base.SelectedItem = "VG"
+                               Form.FL1Per.Text = "31"
                            End Sub)}
         For Each refusal In cases
             ' Each case starts from a good result, which the refusal must clear.
