@@ -312,7 +312,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub F3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FL3Per.KeyDown
+    Private Sub FL3Per_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FL3Per.KeyDown
         If e.KeyCode = Keys.Back Then
             BKSP = True
         Else
@@ -320,7 +320,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub F3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FL3Per.KeyPress
+    Private Sub FL3Per_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FL3Per.KeyPress
         If Not (BKSP) Then
             Dim AllowableChars As String
             AllowableChars = "0123456789."
