@@ -75,7 +75,6 @@ Public Class Form1
         Dim NBTA As Double
         Dim Diff As Double
         Dim TotalRatio As Double
-        Dim Volume As Double
         Dim Remain As Double
         Dim OppoRatio As Double
         Ntb = Val(RawNic.Text)
@@ -98,8 +97,8 @@ Public Class Form1
             TotalRatio = ((Val(RatioP.Text) / 100) * BS)
             Diff = TotalRatio - NBTA
             If Diff < 0 Then
-                MsgBox("With " & RawNic.Text & "mG PG base nicotine, " & Int((NBTA)) & " mL is required, which is more than " _
-                       & Int((TotalRatio.ToString)) & "mL  (" & Int(Val(RatioP.Text)) & "%). " & vbCrLf _
+                MsgBox("With " & RawNic.Text & "mG PG base nicotine, " & Int(NBTA) & " mL is required, which is more than " _
+                       & Int(TotalRatio.ToString) & "mL  (" & Int(Val(RatioP.Text)) & "%). " & vbCrLf _
                        & "Some helpful options: " & vbCrLf _
                        & vbTab & "1)  Increase the strength of your base nicotine" & vbCrLf _
                        & vbTab & "2) Use VG based nicotine" & vbCrLf _
@@ -143,8 +142,8 @@ Public Class Form1
             TotalRatio = ((Val(RatioV.Text) / 100) * BS)
             Diff = TotalRatio - NBTA
             If Diff < 0 Then
-                MsgBox("With " & RawNic.Text & "mG VG base nicotine, " & Int((NBTA)) & " mL is required, which is more than " _
-                       & Int((TotalRatio.ToString)) & "mL  (" & Int(Val(RatioV.Text)) & "%)." & vbCrLf _
+                MsgBox("With " & RawNic.Text & "mG VG base nicotine, " & Int(NBTA) & " mL is required, which is more than " _
+                       & Int(TotalRatio.ToString) & "mL  (" & Int(Val(RatioV.Text)) & "%)." & vbCrLf _
                        & "Some helpful options: " & vbCrLf _
                        & vbTab & "1) Increase the strength of your base nicotine" & vbCrLf _
                        & vbTab & "2) Use PG based nicotine" & vbCrLf _
@@ -375,16 +374,12 @@ Public Class Form1
         R.DefaultExt = "ngr"
         R.Multiselect = False
         If R.ShowDialog() = DialogResult.OK Then
-            Dim sFileName As String
-            sFileName = R.FileName
-            RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(sFileName)
+            RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(R.FileName)
 
         Else
             ' On cancel, the form is left untouched.
             Exit Sub
         End If
-        Dim LineLength As Integer
-        LineLength = Len(RichTextBox1.Text)
         Dim Prop As String
         Prop = ""
         Dim IndexLength As Integer
